@@ -1,0 +1,3 @@
+Public Class frmDisplayPreview
+
+End Class
