@@ -136,12 +136,19 @@ Public Class Form1
     End Sub
 
     Private Sub SaveSettings()
-
+        SaveSetting("Blog Assistant", "Settings", "Title", txtTitle.Text)
+        SaveSetting("Blog Assistant", "Settings", "Introduction", txtIntroduction.Text)
+        SaveSetting("Blog Assistant", "Settings", "Subheadings", txtSubheadings.Text)
+        SaveSetting("Blog Assistant", "Settings", "Conclusion", txtConclusion.Text)
+        SaveSetting("Blog Assistant", "Settings", "CallToAction", txtCallToAction.Text)
     End Sub
 
     Private Sub RestoreSettings()
-
-
+        txtTitle.Text = GetSetting("Blog Assistant", "Settings", "Title", "")
+        txtIntroduction.Text = GetSetting("Blog Assistant", "Settings", "Introduction", "")
+        txtSubheadings.Text = GetSetting("Blog Assistant", "Settings", "Subheadings", "")
+        txtConclusion.Text = GetSetting("Blog Assistant", "Settings", "Conclusion", "")
+        txtCallToAction.Text = GetSetting("Blog Assistant", "Settings", "CallToAction", "")
     End Sub
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click

@@ -26,6 +26,10 @@ Public Class Form1Tests
         Return frm
     End Function
 
+    Private Shared Sub CallPrivate(frm As Form1, strName As String)
+        GetType(Form1).GetMethod(strName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+    End Sub
+
     <Fact>
     Public Sub Start_ReadsResxAndExtractsExample()
         If strProgramDataFolder IsNot Nothing Then File.Delete(strProgramDataFolder & "\Example.txt")
@@ -93,5 +97,23 @@ Public Class Form1Tests
     <Fact>
     Public Sub GetStringOccurences_IgnoresCase()
         Assert.Equal(3, New Form1().GetStringOccurences("Tip: a tip is a TIP.", "tip"))
+    End Sub
+
+    <Fact>
+    Public Sub Settings_AreRestoredOnNextStart()
+        Dim strRun = Path.GetRandomFileName()
+        Dim frm = ShowForm1()
+        frm.txtTitle.Text = "Title " & strRun
+        frm.txtIntroduction.Text = "Line one" & vbNewLine & "Line two " & strRun
+        frm.txtSubheadings.Text = "Subheadings " & strRun
+        frm.txtConclusion.Text = "Conclusion " & strRun
+        frm.txtCallToAction.Text = "Call to action " & strRun
+
+        CallPrivate(frm, "SaveSettings")
+        Dim frmNext = ShowForm1()
+
+        For Each strName In {"txtTitle", "txtIntroduction", "txtSubheadings", "txtConclusion", "txtCallToAction"}
+            Assert.Equal(frm.pnlMain.Controls(strName).Text, frmNext.pnlMain.Controls(strName).Text)
+        Next
     End Sub
 End Class
