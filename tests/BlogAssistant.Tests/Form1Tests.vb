@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Resources
-Imports Blog_Assistant
-
 ''' <summary>
 ''' Each test shows Form1 from a new folder that holds a resources.resx written here, so that
 ''' Form1_Load runs as it does when the program starts. No test closes Form1: its FormClosing
@@ -25,10 +21,6 @@ Public Class Form1Tests
         frm.Show()
         Return frm
     End Function
-
-    Private Shared Sub CallPrivate(frm As Form1, strName As String)
-        GetType(Form1).GetMethod(strName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-    End Sub
 
     <Fact>
     Public Sub Start_ReadsResxAndExtractsExample()
@@ -109,7 +101,7 @@ Public Class Form1Tests
         frm.txtConclusion.Text = "Conclusion " & strRun
         frm.txtCallToAction.Text = "Call to action " & strRun
 
-        CallPrivate(frm, "SaveSettings")
+        GetType(Form1).GetMethod("SaveSettings", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
         Dim frmNext = ShowForm1()
 
         For Each strName In {"txtTitle", "txtIntroduction", "txtSubheadings", "txtConclusion", "txtCallToAction"}
