@@ -23,7 +23,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.btnCalculate = New System.Windows.Forms.Button()
+        Me.btnGenerate = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -54,17 +54,17 @@ Partial Class Form1
         Me.pnlMain.SuspendLayout()
         Me.SuspendLayout()
         '
-        'btnCalculate
+        'btnGenerate
         '
-        Me.btnCalculate.BackColor = System.Drawing.Color.LightGreen
-        Me.btnCalculate.Font = New System.Drawing.Font("Arial", 11.25!)
-        Me.btnCalculate.Location = New System.Drawing.Point(300, 455)
-        Me.btnCalculate.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.btnCalculate.Name = "btnCalculate"
-        Me.btnCalculate.Size = New System.Drawing.Size(133, 36)
-        Me.btnCalculate.TabIndex = 5
-        Me.btnCalculate.Text = "GENERATE"
-        Me.btnCalculate.UseVisualStyleBackColor = False
+        Me.btnGenerate.BackColor = System.Drawing.Color.LightGreen
+        Me.btnGenerate.Font = New System.Drawing.Font("Arial", 11.25!)
+        Me.btnGenerate.Location = New System.Drawing.Point(300, 455)
+        Me.btnGenerate.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnGenerate.Name = "btnGenerate"
+        Me.btnGenerate.Size = New System.Drawing.Size(133, 36)
+        Me.btnGenerate.TabIndex = 5
+        Me.btnGenerate.Text = "GENERATE"
+        Me.btnGenerate.UseVisualStyleBackColor = False
         '
         'MenuStrip1
         '
@@ -148,7 +148,7 @@ Partial Class Form1
         Me.pnlMain.Controls.Add(Me.lblIntroduction)
         Me.pnlMain.Controls.Add(Me.txtTitle)
         Me.pnlMain.Controls.Add(Me.lblTitle)
-        Me.pnlMain.Controls.Add(Me.btnCalculate)
+        Me.pnlMain.Controls.Add(Me.btnGenerate)
         Me.pnlMain.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pnlMain.Location = New System.Drawing.Point(181, 34)
         Me.pnlMain.Name = "pnlMain"
@@ -281,7 +281,7 @@ Partial Class Form1
 
     End Sub
 
-    Friend WithEvents btnCalculate As Button
+    Friend WithEvents btnGenerate As Button
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem

@@ -151,7 +151,7 @@ Public Class Form1
         txtCallToAction.Text = GetSetting("Blog Assistant", "Settings", "CallToAction", "")
     End Sub
 
-    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
+    Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
 
         Dim frm As New frmDisplayPreview
         ' Every colon is removed from the label text, so "Call To Action:" becomes "Call To

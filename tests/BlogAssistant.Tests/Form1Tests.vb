@@ -58,7 +58,7 @@ Public Class Form1Tests
         frm.txtConclusion.Text = "The end"
         frm.txtCallToAction.Text = "Subscribe"
 
-        frm.btnCalculate.PerformClick()
+        frm.btnGenerate.PerformClick()
 
         Dim preview = Application.OpenForms.OfType(Of frmDisplayPreview)().Last()
         Assert.Equal(Join({"Title", "My Post", "Introduction", "Subheadings", "One" & vbNewLine & "Two",
